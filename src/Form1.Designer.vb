@@ -2,7 +2,6 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
@@ -23,7 +22,6 @@ Partial Class Form1
         '
         Me.PictureBox1.Image = Global.My.Resources.Resources.Jalvedex_logo1
         Me.PictureBox1.Location = New System.Drawing.Point(12, 12)
-        Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(200, 100)
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
@@ -31,7 +29,6 @@ Partial Class Form1
         '
         Me.PictureBox2.Image = Global.My.Resources.Resources.Jalvedex_long_copy
         Me.PictureBox2.Location = New System.Drawing.Point(224, 12)
-        Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(440, 100)
         Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
@@ -39,7 +36,6 @@ Partial Class Form1
         '
         Me.PictureBox3.Image = Global.My.Resources.Resources.Jalvedex_logo_smally1
         Me.PictureBox3.Location = New System.Drawing.Point(676, 12)
-        Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(100, 100)
         Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
@@ -47,7 +43,6 @@ Partial Class Form1
         '
         Me.PictureBox4.Image = Global.My.Resources.Resources.Jalvedex_Brake_Poster_2017
         Me.PictureBox4.Location = New System.Drawing.Point(12, 124)
-        Me.PictureBox4.Name = "PictureBox4"
         Me.PictureBox4.Size = New System.Drawing.Size(248, 340)
         Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
@@ -55,7 +50,6 @@ Partial Class Form1
         '
         Me.PictureBox5.Image = Global.My.Resources.Resources.Jalvedex_Vac_Poster_2017
         Me.PictureBox5.Location = New System.Drawing.Point(272, 124)
-        Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(248, 340)
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
@@ -63,14 +57,11 @@ Partial Class Form1
         '
         Me.PictureBox6.Image = Global.My.Resources.Resources.RFS_Catalog_cover
         Me.PictureBox6.Location = New System.Drawing.Point(532, 124)
-        Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(248, 340)
         Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
         'Form1
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = Global.My.Resources.Resources.usb_background_copy
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(788, 476)
@@ -80,7 +71,6 @@ Partial Class Form1
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Name = "Form1"
         Me.Text = "Form1"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
